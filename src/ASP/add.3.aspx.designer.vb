@@ -1,0 +1,405 @@
+Option Strict On
+Option Explicit On
+
+Imports System.Web
+Imports System.Web.UI
+Imports System.Web.UI.HtmlControls
+Imports System.Web.UI.WebControls
+Imports Telerik.Web.UI
+
+Namespace ASP
+Partial Public Class hosts_hosts_add_aspx
+    Inherits Global.hosts_hosts_add
+
+    '''<summary>
+    '''form1 control.
+    '''</summary>
+    Protected WithEvents form1 As HtmlForm
+
+    '''<summary>
+    '''CancelButton control.
+    '''</summary>
+    Protected WithEvents CancelButton As LinkButton
+
+    '''<summary>
+    '''CheckHostButton control.
+    '''</summary>
+    Protected WithEvents CheckHostButton As LinkButton
+
+    '''<summary>
+    '''RequiredFieldValidator1 control.
+    '''</summary>
+    Protected WithEvents RequiredFieldValidator1 As RequiredFieldValidator
+
+    '''<summary>
+    '''RequiredFieldValidator2 control.
+    '''</summary>
+    Protected WithEvents RequiredFieldValidator2 As RequiredFieldValidator
+
+    '''<summary>
+    '''RegularExpressionValidator2 control.
+    '''</summary>
+    Protected WithEvents RegularExpressionValidator2 As RegularExpressionValidator
+
+    '''<summary>
+    '''RegularExpressionValidator1 control.
+    '''</summary>
+    Protected WithEvents RegularExpressionValidator1 As RegularExpressionValidator
+
+    '''<summary>
+    '''ValidationSummary1 control.
+    '''</summary>
+    Protected WithEvents ValidationSummary1 As ValidationSummary
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlCancelButton() As LinkButton
+        Dim button As LinkButton = New LinkButton()
+        CancelButton = button
+        button.ApplyStyleSheetSkin(Me)
+        button.ID = "CancelButton"
+        button.CssClass = "stLink2"
+        button.Text = "Cancel"
+        button.CausesValidation = False
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = button
+        traceData(1) = Nothing
+        traceData(2) = 30806
+        traceData(3) = 124
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return button
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control178() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "            </td>" & vbCrLf & "         </tr>" & vbCrLf & "        </table>" & vbCrLf & "        </div>" & vbCrLf & "            </div>" & vbCrLf & "        ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 30930
+        traceData(3) = 99
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlMainPanel() As RadAjaxPanel
+        Dim panel As RadAjaxPanel = New RadAjaxPanel()
+        MainPanel = panel
+        panel.ApplyStyleSheetSkin(Me)
+        panel.ID = "MainPanel"
+        panel.Width = New Unit(100.0R, UnitType.Percentage)
+        panel.Height = New Unit(100.0R, UnitType.Percentage)
+        panel.CssClass = "mainPanel"
+        Dim parser As IParserAccessor = panel
+        parser.AddParsedSubObject(__BuildControl__control17())
+        parser.AddParsedSubObject(__BuildControlImage2())
+        parser.AddParsedSubObject(__BuildControl__control18())
+        parser.AddParsedSubObject(__BuildControlRadTabStrip1())
+        parser.AddParsedSubObject(__BuildControl__control22())
+        parser.AddParsedSubObject(__BuildControlRadMultiPage1())
+        parser.AddParsedSubObject(__BuildControl__control175())
+        parser.AddParsedSubObject(__BuildControlSaveButton())
+        parser.AddParsedSubObject(__BuildControl__control176())
+        parser.AddParsedSubObject(__BuildControlSaveAddButton())
+        parser.AddParsedSubObject(__BuildControl__control177())
+        parser.AddParsedSubObject(__BuildControlCancelButton())
+        parser.AddParsedSubObject(__BuildControl__control178())
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = panel
+        traceData(1) = Nothing
+        traceData(2) = 4173
+        traceData(3) = 26879
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return panel
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control179() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        </div>" & vbCrLf & vbCrLf & "        ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 31052
+        traceData(3) = 28
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlCheckHostButton() As LinkButton
+        Dim button As LinkButton = New LinkButton()
+        CheckHostButton = button
+        button.ApplyStyleSheetSkin(Me)
+        button.ID = "CheckHostButton"
+        button.Text = "Logon"
+        button.CausesValidation = False
+        DirectCast(button, IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = button
+        traceData(1) = Nothing
+        traceData(2) = 31080
+        traceData(3) = 115
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return button
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control180() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 31195
+        traceData(3) = 10
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator1() As RequiredFieldValidator
+        Dim validator As RequiredFieldValidator = New RequiredFieldValidator()
+        RequiredFieldValidator1 = validator
+        validator.ApplyStyleSheetSkin(Me)
+        validator.ID = "RequiredFieldValidator1"
+        validator.ControlToValidate = "HostName"
+        validator.Display = ValidatorDisplay.None
+        validator.ErrorMessage = "Host Name is a required field"
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = validator
+        traceData(1) = Nothing
+        traceData(2) = 31205
+        traceData(3) = 190
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return validator
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control181() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 31395
+        traceData(3) = 10
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator2() As RequiredFieldValidator
+        Dim validator As RequiredFieldValidator = New RequiredFieldValidator()
+        RequiredFieldValidator2 = validator
+        validator.ApplyStyleSheetSkin(Me)
+        validator.ID = "RequiredFieldValidator2"
+        validator.ControlToValidate = "RemoteConnectionPortNumber"
+        validator.Display = ValidatorDisplay.None
+        validator.ErrorMessage = "Remote Connection Port Number is a required field"
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = validator
+        traceData(1) = Nothing
+        traceData(2) = 31405
+        traceData(3) = 228
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return validator
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control182() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 31633
+        traceData(3) = 10
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator2() As RegularExpressionValidator
+        Dim validator As RegularExpressionValidator = New RegularExpressionValidator()
+        RegularExpressionValidator2 = validator
+        validator.ApplyStyleSheetSkin(Me)
+        validator.ID = "RegularExpressionValidator2"
+        validator.ControlToValidate = "RemoteConnectionPortNumber"
+        validator.Display = ValidatorDisplay.None
+        validator.ValidationExpression = "\b\d+\b"
+        validator.ErrorMessage = "Please enter a positive integer value for the Remote Connection Port Number field"
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = validator
+        traceData(1) = Nothing
+        traceData(2) = 31643
+        traceData(3) = 303
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return validator
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control183() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 31946
+        traceData(3) = 10
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator1() As RegularExpressionValidator
+        Dim validator As RegularExpressionValidator = New RegularExpressionValidator()
+        RegularExpressionValidator1 = validator
+        validator.ApplyStyleSheetSkin(Me)
+        validator.ID = "RegularExpressionValidator1"
+        validator.ControlToValidate = "DatabasePortNumber"
+        validator.Display = ValidatorDisplay.None
+        validator.ValidationExpression = "\b\d+\b"
+        validator.ErrorMessage = "Please enter a positive integer value for the Database Port Number field"
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = validator
+        traceData(1) = Nothing
+        traceData(2) = 31956
+        traceData(3) = 286
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return validator
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control184() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 32242
+        traceData(3) = 10
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlValidationSummary1() As ValidationSummary
+        Dim summary As ValidationSummary = New ValidationSummary()
+        ValidationSummary1 = summary
+        summary.ApplyStyleSheetSkin(Me)
+        summary.ID = "ValidationSummary1"
+        summary.Height = New Unit(67.0R, UnitType.Pixel)
+        summary.ShowMessageBox = True
+        summary.ShowSummary = False
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = summary
+        traceData(1) = Nothing
+        traceData(2) = 32252
+        traceData(3) = 120
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return summary
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control185() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        " & vbCrLf & "    ")
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 32372
+        traceData(3) = 16
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlform1() As HtmlForm
+        Dim form As HtmlForm = New HtmlForm()
+        form1 = form
+        form.ID = "form1"
+        Dim parser As IParserAccessor = form
+        parser.AddParsedSubObject(__BuildControl__control7())
+        parser.AddParsedSubObject(__BuildControlRadScriptManager1())
+        parser.AddParsedSubObject(__BuildControl__control8())
+        parser.AddParsedSubObject(__BuildControlRadAjaxManager1())
+        parser.AddParsedSubObject(__BuildControl__control16())
+        parser.AddParsedSubObject(__BuildControlMainPanel())
+        parser.AddParsedSubObject(__BuildControl__control179())
+        parser.AddParsedSubObject(__BuildControlCheckHostButton())
+        parser.AddParsedSubObject(__BuildControl__control180())
+        parser.AddParsedSubObject(__BuildControlRequiredFieldValidator1())
+        parser.AddParsedSubObject(__BuildControl__control181())
+        parser.AddParsedSubObject(__BuildControlRequiredFieldValidator2())
+        parser.AddParsedSubObject(__BuildControl__control182())
+        parser.AddParsedSubObject(__BuildControlRegularExpressionValidator2())
+        parser.AddParsedSubObject(__BuildControl__control183())
+        parser.AddParsedSubObject(__BuildControlRegularExpressionValidator1())
+        parser.AddParsedSubObject(__BuildControl__control184())
+        parser.AddParsedSubObject(__BuildControlValidationSummary1())
+        parser.AddParsedSubObject(__BuildControl__control185())
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = form
+        traceData(1) = Nothing
+        traceData(2) = 3246
+        traceData(3) = 29149
+        traceData(4) = False
+        Me.__PageInspector_SetTraceData(traceData)
+        Return form
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control186() As LiteralControl
+        Dim literal As LiteralControl = New LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf & vbCrLf)
+        Dim traceData As Object() = New Object(4) {}
+        traceData(0) = literal
+        traceData(1) = Nothing
+        traceData(2) = 32395
+        traceData(3) = 22
+        traceData(4) = True
+        Me.__PageInspector_SetTraceData(traceData)
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControlTree(ByVal __ctrl As hosts_hosts_add_aspx)
+        __ctrl.ViewStateEncryptionMode = ViewStateEncryptionMode.Always
+        InitializeCulture()
+        Dim parser As IParserAccessor = __ctrl
+        parser.AddParsedSubObject(__BuildControl__control2())
+        parser.AddParsedSubObject(__BuildControlHead1())
+        parser.AddParsedSubObject(__BuildControl__control6())
+        parser.AddParsedSubObject(__BuildControlform1())
+        parser.AddParsedSubObject(__BuildControl__control186())
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Protected Overrides Sub FrameworkInitialize()
+        MyBase.FrameworkInitialize()
+        Me.SetStringResourcePointer(__stringResource, 0)
+        __BuildControlTree(Me)
+        AddWrappedFileDependencies(__fileDependencies)
+        Request.ValidateInput()
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Public Overrides Function GetTypeHashCode() As Integer
+        Return -532205454
+    End Function
+
+    <DebuggerNonUserCode()>
+    Public Overrides Sub ProcessRequest(ByVal context As HttpContext)
+        MyBase.ProcessRequest(context)
+    End Sub
+End Class
+End Namespace
