@@ -11,46 +11,6 @@ Namespace ASP
 Partial Public Class hosts_hosts_add_aspx
     Inherits Global.hosts_hosts_add
 
-    '''<summary>
-    '''form1 control.
-    '''</summary>
-    Protected WithEvents form1 As HtmlForm
-
-    '''<summary>
-    '''CancelButton control.
-    '''</summary>
-    Protected WithEvents CancelButton As LinkButton
-
-    '''<summary>
-    '''CheckHostButton control.
-    '''</summary>
-    Protected WithEvents CheckHostButton As LinkButton
-
-    '''<summary>
-    '''RequiredFieldValidator1 control.
-    '''</summary>
-    Protected WithEvents RequiredFieldValidator1 As RequiredFieldValidator
-
-    '''<summary>
-    '''RequiredFieldValidator2 control.
-    '''</summary>
-    Protected WithEvents RequiredFieldValidator2 As RequiredFieldValidator
-
-    '''<summary>
-    '''RegularExpressionValidator2 control.
-    '''</summary>
-    Protected WithEvents RegularExpressionValidator2 As RegularExpressionValidator
-
-    '''<summary>
-    '''RegularExpressionValidator1 control.
-    '''</summary>
-    Protected WithEvents RegularExpressionValidator1 As RegularExpressionValidator
-
-    '''<summary>
-    '''ValidationSummary1 control.
-    '''</summary>
-    Protected WithEvents ValidationSummary1 As ValidationSummary
-
     <DebuggerNonUserCode()>
     Private Function __BuildControlCancelButton() As LinkButton
         Dim button As LinkButton = New LinkButton()

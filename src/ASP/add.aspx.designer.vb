@@ -9,6 +9,7 @@ Namespace ASP
 <Global.System.Runtime.CompilerServices.CompilerGlobalScope()>
 Partial Public Class hosts_hosts_add_aspx
     Inherits Global.hosts_hosts_add
+    Implements Global.System.Web.SessionState.IRequiresSessionState
 
     Private Shared __initialized As Boolean
     Private Shared __stringResource As Object
@@ -16,69 +17,6 @@ Partial Public Class hosts_hosts_add_aspx
     Private Shared __PageInspector_SetTraceDataMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("SetTraceData")
     Private Shared __PageInspector_BeginRenderTracingMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("BeginRenderTracing")
     Private Shared __PageInspector_EndRenderTracingMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("EndRenderTracing")
-
-    '''<summary>
-    '''litHead control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents litHead As Global.System.Web.UI.WebControls.Literal
-
-    '''<summary>
-    '''Head1 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
-
-    '''<summary>
-    '''Image2 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Image2 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''Label5 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Label5 As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''HostName control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents HostName As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''TitleLabel control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents TitleLabel As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''RemoteConnectionType control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents RemoteConnectionType As Global.System.Web.UI.WebControls.RadioButtonList
 
     <DebuggerNonUserCode()>
     Public Sub New()
@@ -116,7 +54,7 @@ Partial Public Class hosts_hosts_add_aspx
         End If
     End Function
 
-    Private Sub __PageInspector_SetTraceData(parameters As Object())
+    Private Sub __PageInspector_SetTraceData(ParamArray parameters As Object())
         If __PageInspector_SetTraceDataMethod IsNot Nothing Then
             __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
         End If

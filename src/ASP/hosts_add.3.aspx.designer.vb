@@ -7,11 +7,6 @@ Namespace ASP
 Partial Public Class hosts_hosts_add_aspx
     Inherits Global.hosts_hosts_add
 
-    '''<summary>
-    '''Control Label6.
-    '''</summary>
-    Protected WithEvents Label6 As Global.System.Web.UI.WebControls.Label
-
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control130() As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
