@@ -3,7 +3,6 @@
 Namespace Telerik.Web.UI
 
     Public Enum RadComboBoxFilter
-        None
         Contains
     End Enum
 
