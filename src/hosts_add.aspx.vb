@@ -204,7 +204,7 @@ Partial Class hosts_hosts_add
 
         ' Oracle needs both an instance name and a port. The check runs before saving, so nothing
         ' is added when either is empty.
-        If DatabaseServerType.SelectedValue = "Oracle" And (SQLInstanceName.Text = "" Or DatabasePortNumber.Text = "") Then
+        If DatabaseServerType.Items.FindByValue("Oracle").Selected And (SQLInstanceName.Text = "" Or DatabasePortNumber.Text = "") Then
             script = "alert('You must specify a Service Name and Port Number for Oracle database servers.');"
             ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", script.ToString(), True)
             Exit Sub
@@ -255,7 +255,7 @@ Partial Class hosts_hosts_add
             Exit Sub
         End If
 
-        If DatabaseServerType.SelectedValue = "Oracle" And (SQLInstanceName.Text = "" Or DatabasePortNumber.Text = "") Then
+        If DatabaseServerType.Items.FindByValue("Oracle").Selected And (SQLInstanceName.Text = "" Or DatabasePortNumber.Text = "") Then
             script = "alert('You must specify a Service Name and Port Number for Oracle database servers.');"
             ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", script.ToString(), True)
             Exit Sub

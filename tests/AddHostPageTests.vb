@@ -168,11 +168,14 @@ Public Class AddHostPageTests
 
     <Fact>
     Public Sub OracleNeedsAServiceNameAndAPortBeforeSaving()
-        For Each missing In {({"SQLInstanceName", ""}), ({"DatabasePortNumber", ""})}
+        For Each missing In {({"SQLInstanceName", ""}), ({"DatabasePortNumber", ""}), ({"DatabaseServerType$0", "MSSQL", "SQLInstanceName", ""})}
             Dim form = OpenForm().PostBack("SaveButton", {"HostName", "oracle01", "DatabaseServerType$2", "Oracle", "SQLInstanceName", "ORCL", "DatabasePortNumber", "1521"}.Concat(missing).ToArray())
             Assert.Contains("alert('You must specify a Service Name and Port Number for Oracle database servers.');", form.Html)
             Assert.Empty(StoredHosts("oracle01"))
         Next
+        Dim saveAdd = OpenForm().PostBack("SaveAddButton", "HostName", "oracle01", "DatabaseServerType$0", "MSSQL", "DatabaseServerType$2", "Oracle", "DatabasePortNumber", "1521")
+        Assert.Contains("alert('You must specify a Service Name and Port Number for Oracle database servers.');", saveAdd.Html)
+        Assert.Empty(StoredHosts("oracle01"))
 
         OpenForm().PostBack("SaveButton", "HostName", "oracle01", "DatabaseServerType$2", "Oracle", "SQLInstanceName", "ORCL", "DatabasePortNumber", "1521")
         Assert.Single(StoredHosts("oracle01"))
