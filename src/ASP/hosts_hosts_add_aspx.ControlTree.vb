@@ -20,26 +20,14 @@ Partial Public Class hosts_hosts_add_aspx
         button.CssClass = "stLink2"
         button.Text = "Cancel"
         button.CausesValidation = False
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = button
-        traceData(1) = Nothing
-        traceData(2) = 30806
-        traceData(3) = 124
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 30806, 124, False})
         Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control178() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "            </td>" & vbCrLf & "         </tr>" & vbCrLf & "        </table>" & vbCrLf & "        </div>" & vbCrLf & "            </div>" & vbCrLf & "        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 30930
-        traceData(3) = 99
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 30930, 99, True})
         Return literal
     End Function
 
@@ -66,26 +54,14 @@ Partial Public Class hosts_hosts_add_aspx
         parser.AddParsedSubObject(__BuildControl__control177())
         parser.AddParsedSubObject(__BuildControlCancelButton())
         parser.AddParsedSubObject(__BuildControl__control178())
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = panel
-        traceData(1) = Nothing
-        traceData(2) = 4173
-        traceData(3) = 26879
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {panel, Nothing, 4173, 26879, False})
         Return panel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control179() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        </div>" & vbCrLf & vbCrLf & "        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 31052
-        traceData(3) = 28
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 31052, 28, True})
         Return literal
     End Function
 
@@ -98,26 +74,14 @@ Partial Public Class hosts_hosts_add_aspx
         button.Text = "Logon"
         button.CausesValidation = False
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = button
-        traceData(1) = Nothing
-        traceData(2) = 31080
-        traceData(3) = 115
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 31080, 115, False})
         Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control180() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 31195
-        traceData(3) = 10
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 31195, 10, True})
         Return literal
     End Function
 
@@ -130,26 +94,14 @@ Partial Public Class hosts_hosts_add_aspx
         validator.ControlToValidate = "HostName"
         validator.Display = ValidatorDisplay.None
         validator.ErrorMessage = "Host Name is a required field"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = validator
-        traceData(1) = Nothing
-        traceData(2) = 31205
-        traceData(3) = 190
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {validator, Nothing, 31205, 190, False})
         Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control181() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 31395
-        traceData(3) = 10
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 31395, 10, True})
         Return literal
     End Function
 
@@ -162,26 +114,14 @@ Partial Public Class hosts_hosts_add_aspx
         validator.ControlToValidate = "RemoteConnectionPortNumber"
         validator.Display = ValidatorDisplay.None
         validator.ErrorMessage = "Remote Connection Port Number is a required field"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = validator
-        traceData(1) = Nothing
-        traceData(2) = 31405
-        traceData(3) = 228
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {validator, Nothing, 31405, 228, False})
         Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control182() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 31633
-        traceData(3) = 10
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 31633, 10, True})
         Return literal
     End Function
 
@@ -195,26 +135,14 @@ Partial Public Class hosts_hosts_add_aspx
         validator.Display = ValidatorDisplay.None
         validator.ValidationExpression = "\b\d+\b"
         validator.ErrorMessage = "Please enter a positive integer value for the Remote Connection Port Number field"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = validator
-        traceData(1) = Nothing
-        traceData(2) = 31643
-        traceData(3) = 303
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {validator, Nothing, 31643, 303, False})
         Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control183() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 31946
-        traceData(3) = 10
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 31946, 10, True})
         Return literal
     End Function
 
@@ -228,26 +156,14 @@ Partial Public Class hosts_hosts_add_aspx
         validator.Display = ValidatorDisplay.None
         validator.ValidationExpression = "\b\d+\b"
         validator.ErrorMessage = "Please enter a positive integer value for the Database Port Number field"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = validator
-        traceData(1) = Nothing
-        traceData(2) = 31956
-        traceData(3) = 286
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {validator, Nothing, 31956, 286, False})
         Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control184() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 32242
-        traceData(3) = 10
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 32242, 10, True})
         Return literal
     End Function
 
@@ -260,26 +176,14 @@ Partial Public Class hosts_hosts_add_aspx
         summary.Height = New Unit(67.0R, UnitType.Pixel)
         summary.ShowMessageBox = True
         summary.ShowSummary = False
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = summary
-        traceData(1) = Nothing
-        traceData(2) = 32252
-        traceData(3) = 120
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {summary, Nothing, 32252, 120, False})
         Return summary
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control185() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        " & vbCrLf & "    ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 32372
-        traceData(3) = 16
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 32372, 16, True})
         Return literal
     End Function
 
@@ -308,26 +212,14 @@ Partial Public Class hosts_hosts_add_aspx
         parser.AddParsedSubObject(__BuildControl__control184())
         parser.AddParsedSubObject(__BuildControlValidationSummary1())
         parser.AddParsedSubObject(__BuildControl__control185())
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = form
-        traceData(1) = Nothing
-        traceData(2) = 3246
-        traceData(3) = 29149
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {form, Nothing, 3246, 29149, False})
         Return form
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control186() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf & vbCrLf)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 32395
-        traceData(3) = 22
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 32395, 22, True})
         Return literal
     End Function
 

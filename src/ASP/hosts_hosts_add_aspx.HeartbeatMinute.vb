@@ -13,13 +13,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "35"
         item.Value = "35"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23233
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23233, 48, False})
         Return item
     End Function
 
@@ -29,13 +23,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "36"
         item.Value = "36"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23331
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23331, 48, False})
         Return item
     End Function
 
@@ -45,13 +33,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "37"
         item.Value = "37"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23429
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23429, 48, False})
         Return item
     End Function
 
@@ -61,13 +43,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "38"
         item.Value = "38"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23527
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23527, 48, False})
         Return item
     End Function
 
@@ -77,13 +53,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "39"
         item.Value = "39"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23625
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23625, 48, False})
         Return item
     End Function
 
@@ -93,13 +63,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "40"
         item.Value = "40"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23723
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23723, 48, False})
         Return item
     End Function
 
@@ -109,13 +73,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "41"
         item.Value = "41"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23821
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23821, 48, False})
         Return item
     End Function
 
@@ -125,13 +83,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "42"
         item.Value = "42"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 23919
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 23919, 48, False})
         Return item
     End Function
 
@@ -141,13 +93,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "43"
         item.Value = "43"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24017
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24017, 48, False})
         Return item
     End Function
 
@@ -157,13 +103,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "44"
         item.Value = "44"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24115
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24115, 48, False})
         Return item
     End Function
 
@@ -173,13 +113,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "45"
         item.Value = "45"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24213
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24213, 48, False})
         Return item
     End Function
 
@@ -189,13 +123,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "46"
         item.Value = "46"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24311
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24311, 48, False})
         Return item
     End Function
 
@@ -205,13 +133,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "47"
         item.Value = "47"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24409
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24409, 48, False})
         Return item
     End Function
 
@@ -221,13 +143,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "48"
         item.Value = "48"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24507
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24507, 48, False})
         Return item
     End Function
 
@@ -237,13 +153,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "49"
         item.Value = "49"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24605
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24605, 48, False})
         Return item
     End Function
 
@@ -253,13 +163,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "50"
         item.Value = "50"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24703
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24703, 48, False})
         Return item
     End Function
 
@@ -269,13 +173,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "51"
         item.Value = "51"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24801
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24801, 48, False})
         Return item
     End Function
 
@@ -285,13 +183,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "52"
         item.Value = "52"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24899
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24899, 48, False})
         Return item
     End Function
 
@@ -301,13 +193,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "53"
         item.Value = "53"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 24997
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 24997, 48, False})
         Return item
     End Function
 
@@ -317,13 +203,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "54"
         item.Value = "54"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 25095
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 25095, 48, False})
         Return item
     End Function
 
@@ -333,13 +213,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "55"
         item.Value = "55"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 25193
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 25193, 48, False})
         Return item
     End Function
 
@@ -349,13 +223,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "56"
         item.Value = "56"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 25291
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 25291, 48, False})
         Return item
     End Function
 
@@ -365,13 +233,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "57"
         item.Value = "57"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 25389
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 25389, 48, False})
         Return item
     End Function
 
@@ -381,13 +243,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "58"
         item.Value = "58"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 25487
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 25487, 48, False})
         Return item
     End Function
 
@@ -397,13 +253,7 @@ Partial Public Class hosts_hosts_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "59"
         item.Value = "59"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 25585
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 25585, 48, False})
         Return item
     End Function
 
@@ -543,13 +393,7 @@ Partial Public Class hosts_hosts_add_aspx
         combo.MaxHeight = New Global.System.Web.UI.WebControls.Unit(200.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         combo.DropDownCssClass = "multipleRowsColumns"
         __BuildControl__control94(combo.Items)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 19540
-        traceData(3) = 6211
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 19540, 6211, False})
         Return combo
     End Function
 
@@ -572,13 +416,7 @@ Partial Public Class hosts_hosts_add_aspx
             "                                <table>                           " & vbCrLf &
             "                                <tr>" & vbCrLf &
             "                                    <td style=""height: 25px; width: 125px;"">")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25751
-        traceData(3) = 1041
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25751, 1041, True})
         Return literal
     End Function
 
@@ -589,13 +427,7 @@ Partial Public Class hosts_hosts_add_aspx
         label.ApplyStyleSheetSkin(Me)
         label.ID = "Label6"
         label.Text = "Connection Type"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 26792
-        traceData(3) = 73
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 26792, 73, False})
         Return label
     End Function
 
@@ -606,13 +438,7 @@ Partial Public Class hosts_hosts_add_aspx
             "                                    </td>" & vbCrLf &
             "                                    <td style=""height: 25px;"">" & vbCrLf &
             "                                        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 26865
-        traceData(3) = 185
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 26865, 185, True})
         Return literal
     End Function
 
@@ -681,13 +507,7 @@ Partial Public Class hosts_hosts_add_aspx
         list.CausesValidation = False
         list.AutoPostBack = True
         __BuildControl__control157(list.Items)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = list
-        traceData(1) = Nothing
-        traceData(2) = 27050
-        traceData(3) = 686
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 27050, 686, False})
         Return list
     End Function
 End Class
