@@ -113,12 +113,8 @@ Partial Class hosts_hosts_add
 
     Sub QueryHostTypes()
 
-        Dim strSearchString As String = ""
-        Dim strCriteria As String = ""
-
         Dim counter As Integer = 0
         Dim dtHostTypes As New DataTable
-        Dim SQL As String = ""
 
         Dim Fields(0) As String
         Fields(0) = ""
@@ -152,12 +148,8 @@ Partial Class hosts_hosts_add
 
     Sub QueryOperatingSystems()
 
-        Dim strSearchString As String = ""
-        Dim strCriteria As String = ""
-
         Dim counter As Integer = 0
         Dim dtOperatingSystems As New DataTable
-        Dim SQL As String = ""
 
         dtOperatingSystems = Passwordstate.OperatingSystem.QueryOperatingSystems("", "")
 
