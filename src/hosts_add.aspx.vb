@@ -60,10 +60,10 @@ Partial Class hosts_hosts_add
 
         Dim counter As Integer = 0
         For Each Row As DataRow In SiteLocationsDT.Rows
-            Dim TreeNode As New RadComboBoxItem
-            TreeNode.Text = Row("SiteLocation").ToString
-            TreeNode.Value = Row("SiteID")
-            Sites.Items.Insert(counter, TreeNode)
+            Dim Item As New RadComboBoxItem
+            Item.Text = Row("SiteLocation").ToString
+            Item.Value = Row("SiteID")
+            Sites.Items.Insert(counter, Item)
             counter = counter + 1
         Next
 
@@ -128,16 +128,16 @@ Partial Class hosts_hosts_add
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             For Each Row As DataRow In dtHostTypes.Rows
-                Dim TreeNode As New RadComboBoxItem
-                TreeNode.Text = Row("HostType").ToString
-                TreeNode.Value = Row("HostType").ToString
+                Dim Item As New RadComboBoxItem
+                Item.Text = Row("HostType").ToString
+                Item.Value = Row("HostType").ToString
                 ' This preselection only covers the first load of the list, because Page_Load then
                 ' sets SelectedValue itself.
                 If Request.QueryString("HostType") = Row("HostType").ToString Then
-                    TreeNode.Selected = True
+                    Item.Selected = True
                 End If
 
-                HostTypes.Items.Insert(counter, TreeNode)
+                HostTypes.Items.Insert(counter, Item)
                 counter = counter + 1
             Next
         End If
@@ -160,17 +160,17 @@ Partial Class hosts_hosts_add
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             For Each Row As DataRow In dtOperatingSystems.Rows
-                Dim TreeNode As New RadComboBoxItem
-                TreeNode.Text = Row("OperatingSystem").ToString
-                TreeNode.Value = Row("OperatingSystem").ToString
+                Dim Item As New RadComboBoxItem
+                Item.Text = Row("OperatingSystem").ToString
+                Item.Value = Row("OperatingSystem").ToString
                 If Request.QueryString("OperatingSystem") = Row("OperatingSystem").ToString Then
-                    TreeNode.Selected = True
+                    Item.Selected = True
                 End If
 
                 ' Only rows whose HostType matches the current selection are added. The counter
                 ' tracks inserted items, so the query order is kept.
                 If HostTypes.SelectedValue = Row("HostType").ToString Then
-                    OperatingSystems.Items.Insert(counter, TreeNode)
+                    OperatingSystems.Items.Insert(counter, Item)
                     counter = counter + 1
                 End If
             Next
